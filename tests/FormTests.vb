@@ -1,0 +1,60 @@
+Public Module Lua
+    ''' <summary>Form1_Load reads its Lua files from the folder of UnitTests.exe.</summary>
+    Public Function LuaPath(name As String) As String
+        Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name)
+    End Function
+
+    ''' <summary>Writes Defaults.lua and the given files beside UnitTests.exe, removing the other Lua files.</summary>
+    Public Sub WriteLua(ParamArray files As String())
+        For Each f In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*.lua")
+            File.Delete(f)
+        Next
+        File.WriteAllText(LuaPath("Defaults.lua"), "-- defaults" & vbLf & "AggroHP = 60" & vbLf & "AggroSP = 0" & vbLf & "AggroDist = 10" & vbLf &
+            "UseAutoSkill_MinSP = 30" & vbLf & "AutoSkillDelay = 300" & vbLf & "AutoSkillLimit = 100" & vbLf & "FollowStayBack = 3" & vbLf &
+            "SpawnDelay = 1000" & vbLf & "KiteBounds = 8" & vbLf & "MoveBounds = 15" & vbLf & "KiteStep = 5" & vbLf & "KiteParanoidStep = 2" & vbLf &
+            "KiteThreshold = 3" & vbLf & "KiteParanoidThreshold = 2" & vbLf & "ChaseGiveUp = 3" & vbLf & "RestXOff = 1" & vbLf & "RestYOff = 0" & vbLf &
+            "AssumeHomun = 0" & vbLf & "PVPmode = 0" & vbLf & "DoNotChase = 0" & vbLf & "UseDanceAttack = 0" & vbLf & "SuperPassive = 0" & vbLf &
+            "KiteMonsters = 0" & vbLf & "UseOrbitWalk = 0" & vbLf & "UseAutoQuicken = 0" & vbLf & "UseAutoGuard = 0" & vbLf & "ForceKite = 0" & vbLf &
+            "KiteParanoid = 0" & vbLf & "UseAutoSkill = 0" & vbLf & "UseSkillOnly = 0" & vbLf & "AutoMobCount = 2" & vbLf & "AutoPushbackThreshold = 2" & vbLf &
+            "UseRandWalk = 0" & vbLf & "UseRouteWalk = 0" & vbLf & "UseAutoSight = 0" & vbLf & "UseAutoMag = 0" & vbLf & "UseProvokeOwner = 0" & vbLf &
+            "UseSacrificeOwner = 0" & vbLf & "UseAutoPushback = 0" & vbLf)
+        For i = 0 To files.Length - 1 Step 2
+            File.WriteAllText(LuaPath(files(i)), files(i + 1))
+        Next
+    End Sub
+
+    ''' <summary>Shows a Form1, which loads the Lua files in its Load event.</summary>
+    Public Function ShowForm() As AAIConfig.Form1
+        Dim form As New AAIConfig.Form1
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    Public Function Find(Of T As Control)(form As Form, name As String) As T
+        Return CType(form.Controls.Find(name, True)(0), T)
+    End Function
+
+    ''' <summary>Selects the tab that holds the control, so that its buttons answer PerformClick.</summary>
+    Public Function OnTab(Of T As Control)(form As Form, name As String) As T
+        Dim ctl As T = Find(Of T)(form, name)
+        Dim page As Control = ctl.Parent
+        Do Until TypeOf page Is TabPage
+            page = page.Parent
+        Loop
+        Find(Of TabControl)(form, "TabControl1").SelectedTab = CType(page, TabPage)
+        Application.DoEvents()
+        Return ctl
+    End Function
+End Module
+
+Public Class StartTests
+    <Fact>
+    Public Sub LoadsDefaultsWithTheHomunculusOverride()
+        WriteLua("H_Config.lua", "AggroHP = 75" & vbLf)
+        Using form = ShowForm()
+            Assert.Equal(75D, Find(Of NumericUpDown)(form, "H_AggroHP").Value)
+            Assert.Equal(60D, Find(Of NumericUpDown)(form, "M_AggroHP").Value)
+        End Using
+    End Sub
+End Class
