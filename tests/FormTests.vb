@@ -31,6 +31,18 @@ Public Module Lua
         Return form
     End Function
 
+    ''' <summary>The integer that a saved settings file gives the key.</summary>
+    Public Function Setting(file As String, key As String) As Integer
+        Dim m = System.Text.RegularExpressions.Regex.Match(IO.File.ReadAllText(LuaPath(file)), "(?m)^" & key & "\s*=\s*(-?\d+)")
+        Assert.True(m.Success, key & " is missing from " & file)
+        Return CInt(m.Groups(1).Value)
+    End Function
+
+    Public Sub Click(form As Form, name As String)
+        OnTab(Of Button)(form, name).PerformClick()
+        Application.DoEvents()
+    End Sub
+
     Public Function Find(Of T As Control)(form As Form, name As String) As T
         Return CType(form.Controls.Find(name, True)(0), T)
     End Function
@@ -39,10 +51,10 @@ Public Module Lua
     Public Function OnTab(Of T As Control)(form As Form, name As String) As T
         Dim ctl As T = Find(Of T)(form, name)
         Dim page As Control = ctl.Parent
-        Do Until TypeOf page Is TabPage
+        Do Until page Is Nothing OrElse TypeOf page Is TabPage
             page = page.Parent
         Loop
-        Find(Of TabControl)(form, "TabControl1").SelectedTab = CType(page, TabPage)
+        If page IsNot Nothing Then Find(Of TabControl)(form, "TabControl1").SelectedTab = CType(page, TabPage)
         Application.DoEvents()
         Return ctl
     End Function
