@@ -4,20 +4,12 @@ Public Module Lua
         Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name)
     End Function
 
-    ''' <summary>Writes Defaults.lua and the given files beside UnitTests.exe, removing the other Lua files.</summary>
+    ''' <summary>Copies stubs/Defaults.lua and writes the given files beside UnitTests.exe, removing the other Lua files.</summary>
     Public Sub WriteLua(ParamArray files As String())
         For Each f In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*.lua")
             File.Delete(f)
         Next
-        File.WriteAllText(LuaPath("Defaults.lua"), "-- defaults" & vbLf & "AggroHP = 60" & vbLf & "AggroSP = 0" & vbLf & "AggroDist = 10" & vbLf &
-            "UseAutoSkill_MinSP = 30" & vbLf & "AutoSkillDelay = 300" & vbLf & "AutoSkillLimit = 100" & vbLf & "FollowStayBack = 3" & vbLf &
-            "SpawnDelay = 1000" & vbLf & "KiteBounds = 8" & vbLf & "MoveBounds = 15" & vbLf & "KiteStep = 5" & vbLf & "KiteParanoidStep = 2" & vbLf &
-            "KiteThreshold = 3" & vbLf & "KiteParanoidThreshold = 2" & vbLf & "ChaseGiveUp = 3" & vbLf & "RestXOff = 1" & vbLf & "RestYOff = 0" & vbLf &
-            "AssumeHomun = 0" & vbLf & "PVPmode = 0" & vbLf & "DoNotChase = 0" & vbLf & "UseDanceAttack = 0" & vbLf & "SuperPassive = 0" & vbLf &
-            "KiteMonsters = 0" & vbLf & "UseOrbitWalk = 0" & vbLf & "UseAutoQuicken = 0" & vbLf & "UseAutoGuard = 0" & vbLf & "ForceKite = 0" & vbLf &
-            "KiteParanoid = 0" & vbLf & "UseAutoSkill = 0" & vbLf & "UseSkillOnly = 0" & vbLf & "AutoMobCount = 2" & vbLf & "AutoPushbackThreshold = 2" & vbLf &
-            "UseRandWalk = 0" & vbLf & "UseRouteWalk = 0" & vbLf & "UseAutoSight = 0" & vbLf & "UseAutoMag = 0" & vbLf & "UseProvokeOwner = 0" & vbLf &
-            "UseSacrificeOwner = 0" & vbLf & "UseAutoPushback = 0" & vbLf)
+        File.Copy(LuaPath("stubs/Defaults.lua"), LuaPath("Defaults.lua"))
         For i = 0 To files.Length - 1 Step 2
             File.WriteAllText(LuaPath(files(i)), files(i + 1))
         Next

@@ -6,7 +6,7 @@ Public Class SettingsTests
             OnTab(Of NumericUpDown)(form, "H_AggroHP").Value = 80
             Find(Of CheckBox)(form, "H_PVPmode").Checked = True
             OnTab(Of NumericUpDown)(form, "M_AggroDist").Value = 12
-            Find(Of CheckBox)(form, "M_UseAutoSight").Checked = True
+            Find(Of CheckBox)(form, "M_UseProvokeOwner").Checked = True
             Click(form, "Button1")
         End Using
         Assert.Equal(80, Setting("H_Config.lua", "AggroHP"))
@@ -15,7 +15,7 @@ Public Class SettingsTests
             Assert.Equal(80D, Find(Of NumericUpDown)(form, "H_AggroHP").Value)
             Assert.True(Find(Of CheckBox)(form, "H_PVPmode").Checked)
             Assert.Equal(12D, Find(Of NumericUpDown)(form, "M_AggroDist").Value)
-            Assert.True(Find(Of CheckBox)(form, "M_UseAutoSight").Checked)
+            Assert.True(Find(Of CheckBox)(form, "M_UseProvokeOwner").Checked)
             Assert.False(Find(Of CheckBox)(form, "M_PVPmode").Checked)
         End Using
     End Sub
