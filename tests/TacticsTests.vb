@@ -48,8 +48,9 @@ Public Class TacticsTests
             Find(Of NumericUpDown)(form, side & "_MID").Value = 7
             Click(form, saveTact)
             Click(form, "Button1")
-            Assert.Contains(saved, File.ReadAllLines(LuaPath(side & "_Tactics.lua")))
-            Assert.StartsWith("MyTact[0]=", File.ReadAllLines(LuaPath(side & "_Tactics.lua"))(1))
+            Dim lines = File.ReadAllLines(LuaPath(side & "_Tactics.lua"))
+            Assert.Contains(saved, lines)
+            Assert.StartsWith("MyTact[0]=", lines(1))
             list.SelectedItem = "Poring"
             Click(form, delete)
             Assert.Equal({"New Entry", "Default"}, list.Items.Cast(Of String)())
