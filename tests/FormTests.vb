@@ -61,4 +61,17 @@ Public Class StartTests
             Assert.Equal(60D, Find(Of NumericUpDown)(form, "M_AggroHP").Value)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub QuitClosesTheFormWithoutWritingAnyFile()
+        WriteLua()
+        Using form = ShowForm()
+            Click(form, "Button2")
+            Assert.False(form.Visible)
+            Assert.True(form.IsDisposed, "Quit left the form open")
+            For Each name In {"H_Config.lua", "M_Config.lua", "H_Tactics.lua", "M_Tactics.lua", "PVP_Tact.lua"}
+                Assert.False(File.Exists(LuaPath(name)), name & " was written")
+            Next
+        End Using
+    End Sub
 End Class
