@@ -106,10 +106,9 @@ Partial Public Class Form1
         M_TactList.Items.Add("New Entry")
 
         ConfigPath = Application.ExecutablePath
-        ' Drops the last 13 characters of the executable path. The folder is correct only if the
-        ' executable's file name, extension included, is exactly 13 characters long. The trailing
-        ' separator is kept, which the file names concatenated below rely on.
-        ConfigPath = ConfigPath.Substring(0, ConfigPath.Length - 13)
+        ' Drops the executable's file name from its path. The trailing separator is kept, which the
+        ' file names concatenated below rely on.
+        ConfigPath = ConfigPath.Substring(0, ConfigPath.Length - IO.Path.GetFileName(ConfigPath).Length)
         Dim filenum As Integer
         Dim line, Key As String
         Dim LineID() As String

@@ -62,6 +62,22 @@ Public Class StartTests
         End Using
     End Sub
 
+    ''' <summary>Runs the test above from a copy of this program under another file name, which must not change
+    ''' the folder that Form1_Load reads.</summary>
+    <Fact>
+    Public Sub LoadsFromTheProgramsFolderWhateverItsFileName()
+        Dim copy = LuaPath("Renamed.exe")
+        File.Copy(LuaPath("UnitTests.exe"), copy, True)
+        File.Copy(LuaPath("UnitTests.exe.config"), copy & ".config", True)
+        Dim start As New ProcessStartInfo("mono", """" & copy & """ -method UnitTests.StartTests.LoadsDefaultsWithTheHomunculusOverride") With {
+            .UseShellExecute = False, .RedirectStandardOutput = True}
+        Using run = Process.Start(start)
+            Dim output = run.StandardOutput.ReadToEndAsync()
+            If Not run.WaitForExit(60000) Then run.Kill()
+            Assert.Contains("Total: 1, Errors: 0, Failed: 0", output.Result)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub QuitClosesTheFormWithoutWritingAnyFile()
         WriteLua()
