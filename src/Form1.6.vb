@@ -195,9 +195,8 @@ Partial Public Class Form1
         Dim Kite As String = CStr(TACT_KITE2(H_TactKite.SelectedIndex + 1))
         Dim Cast As String = CStr(TACT_CAST2(H_TactCast.SelectedIndex + 1))
         Dim Push As String = CStr(TACT_PUSH2(H_TactPush.SelectedIndex + 1))
-        ' Entries saved from the H_ side always store "DEBUFF_NEVER", since this side has no
-        ' debuff type to choose.
-        Dim Debuff As String = "DEBUFF_NEVER"
+        ' This side has no debuff type to choose, so debuffing is stored as the first type, "1".
+        Dim Debuff As String = If(H_TactDebuff.SelectedIndex = 0, "DEBUFF_NEVER", CStr(DEBUFF_SKILL2(1)))
         Dim Size As String = CStr(TACT_SIZE2(H_TactSize.SelectedIndex + 1))
         Dim Rescue As String = CStr(TACT_RESCUE2(H_TactRescue.SelectedIndex + 1))
 

@@ -30,12 +30,12 @@ Public Class TacticsTests
             File.ReadAllLines(LuaPath(side & "_Tactics.lua")))
     End Sub
 
-    ''' <summary>Save Tact on a listed name replaces it (the Merc side keeps its debuff type, the Homun side stores
-    ''' DEBUFF_NEVER); Save writes "Default" under index 0, whatever its ID; Delete removes the selected entry and
+    ''' <summary>Save Tact on a listed name replaces it (the Merc side keeps its debuff type, the Homun side, which has
+    ''' no type to choose, stores the first type, 1); Save writes "Default" under index 0, whatever its ID; Delete removes the selected entry and
     ''' selects "New Entry", which it never deletes.</summary>
     <Theory>
     <InlineData("M", "Button6", "Button3", "MyTact[1002]={TACT_IGNORE,5,KITE_NEVER,CAST_PASSIVE,PUSH_NEVER,8225,SIZE_SMALL,RESCUE_ALL} --Poring")>
-    <InlineData("H", "Button5", "Button4", "MyTact[1002]={TACT_IGNORE,5,KITE_NEVER,CAST_PASSIVE,PUSH_NEVER,DEBUFF_NEVER,SIZE_SMALL,RESCUE_ALL} --Poring")>
+    <InlineData("H", "Button5", "Button4", "MyTact[1002]={TACT_IGNORE,5,KITE_NEVER,CAST_PASSIVE,PUSH_NEVER,1,SIZE_SMALL,RESCUE_ALL} --Poring")>
     Public Sub SaveTactReplacesAndDeleteKeepsNewEntry(side As String, saveTact As String, delete As String, saved As String)
         WriteLua(side & "_Tactics.lua", Tactics)
         Using form = ShowForm()
