@@ -130,25 +130,28 @@ Partial Public Class Form1
             filenum = FreeFile()
             FileOpen(filenum, ConfigPath & "Defaults.lua", OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
 
-            Do While Not EOF(filenum)
-                line = LineInput(filenum)
-                ' Only lines starting with "--" at column 0 are treated as comments. Indented
-                ' comments are parsed as settings. Every other line longer than 2 characters must
-                ' read key = integer, optionally followed by a "--" comment, or CInt fails.
-                If line.Length > 2 Then
-                    If line.Substring(0, 2) <> "--" Then
-                        LineID = Split(line, "=")
-                        LineKey = LineID(0).Trim(" "c, Chr(9))
-                        LineValue = Split(LineID(1).Replace(vbTab, " ").Trim(" "c), "--")
-                        LineValue0 = CInt(LineValue(0))
-                        ' Defaults seed both scripts' settings, keyed by name. A key repeated in
-                        ' Defaults.lua makes Add throw.
-                        M_input.Add(LineValue0, LineKey)
-                        H_input.Add(LineValue0, LineKey)
+            Try
+                Do While Not EOF(filenum)
+                    line = LineInput(filenum)
+                    ' Only lines starting with "--" at column 0 are treated as comments. Indented
+                    ' comments are parsed as settings. Every other line longer than 2 characters must
+                    ' read key = integer, optionally followed by a "--" comment, or CInt fails.
+                    If line.Length > 2 Then
+                        If line.Substring(0, 2) <> "--" Then
+                            LineID = Split(line, "=")
+                            LineKey = LineID(0).Trim(" "c, Chr(9))
+                            LineValue = Split(LineID(1).Replace(vbTab, " ").Trim(" "c), "--")
+                            LineValue0 = CInt(LineValue(0))
+                            ' Defaults seed both scripts' settings, keyed by name. A key repeated in
+                            ' Defaults.lua makes Add throw.
+                            M_input.Add(LineValue0, LineKey)
+                            H_input.Add(LineValue0, LineKey)
+                        End If
                     End If
-                End If
-            Loop
-            FileClose(filenum)
+                Loop
+            Finally
+                FileClose(filenum)
+            End Try
 
             ' H_Config.lua overrides only the H settings. A key it adds that Defaults.lua lacks is
             ' simply added.
@@ -156,42 +159,48 @@ Partial Public Class Form1
                 filenum = FreeFile()
                 FileOpen(filenum, ConfigPath & "H_Config.lua", OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
 
-                Do While Not EOF(filenum)
-                    line = LineInput(filenum)
-                    If line.Length > 2 Then
-                        If line.Substring(0, 2) <> "--" Then
-                            LineID = Split(line, "=")
-                            LineKey = LineID(0).Trim(" "c, Chr(9))
-                            LineValue = Split(LineID(1).Replace(vbTab, " ").Trim(" "c), "--")
-                            LineValue0 = CInt(LineValue(0))
-                            ' The collection cannot replace an item in place, so an override
-                            ' removes the default and re-adds it under the same key.
-                            If H_input.Contains(LineKey) Then H_input.Remove(LineKey)
-                            H_input.Add(LineValue0, LineKey)
+                Try
+                    Do While Not EOF(filenum)
+                        line = LineInput(filenum)
+                        If line.Length > 2 Then
+                            If line.Substring(0, 2) <> "--" Then
+                                LineID = Split(line, "=")
+                                LineKey = LineID(0).Trim(" "c, Chr(9))
+                                LineValue = Split(LineID(1).Replace(vbTab, " ").Trim(" "c), "--")
+                                LineValue0 = CInt(LineValue(0))
+                                ' The collection cannot replace an item in place, so an override
+                                ' removes the default and re-adds it under the same key.
+                                If H_input.Contains(LineKey) Then H_input.Remove(LineKey)
+                                H_input.Add(LineValue0, LineKey)
+                            End If
                         End If
-                    End If
-                Loop
-                FileClose(filenum)
+                    Loop
+                Finally
+                    FileClose(filenum)
+                End Try
             End If
 
             If My.Computer.FileSystem.FileExists(ConfigPath & "M_Config.lua") Then
                 filenum = FreeFile()
                 FileOpen(filenum, ConfigPath & "M_Config.lua", OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
 
-                Do While Not EOF(filenum)
-                    line = LineInput(filenum)
-                    If line.Length > 2 Then
-                        If line.Substring(0, 2) <> "--" Then
-                            LineID = Split(line, "=")
-                            LineKey = LineID(0).Trim(" "c, Chr(9))
-                            LineValue = Split(LineID(1).Replace(vbTab, " ").Trim(" "c), "--")
-                            LineValue0 = CInt(LineValue(0))
-                            If M_input.Contains(LineKey) Then M_input.Remove(LineKey)
-                            M_input.Add(LineValue0, LineKey)
+                Try
+                    Do While Not EOF(filenum)
+                        line = LineInput(filenum)
+                        If line.Length > 2 Then
+                            If line.Substring(0, 2) <> "--" Then
+                                LineID = Split(line, "=")
+                                LineKey = LineID(0).Trim(" "c, Chr(9))
+                                LineValue = Split(LineID(1).Replace(vbTab, " ").Trim(" "c), "--")
+                                LineValue0 = CInt(LineValue(0))
+                                If M_input.Contains(LineKey) Then M_input.Remove(LineKey)
+                                M_input.Add(LineValue0, LineKey)
+                            End If
                         End If
-                    End If
-                Loop
-                FileClose(filenum)
+                    Loop
+                Finally
+                    FileClose(filenum)
+                End Try
             End If
 
             If My.Computer.FileSystem.FileExists(ConfigPath & "M_Tactics.lua") Then
