@@ -31,8 +31,8 @@ Public Class TacticsTests
     End Sub
 
     ''' <summary>Save Tact on a listed name replaces it (the Merc side keeps its debuff type, the Homun side, which has
-    ''' no type to choose, stores the first type, 1); Save writes "Default" under index 0, whatever its ID; Delete removes the selected entry and
-    ''' selects "New Entry", which it never deletes.</summary>
+    ''' no type to choose, stores the first type, 1); Save writes "Default" under index 0, whatever its ID; Delete
+    ''' removes the selected entry and selects "New Entry", which it never deletes.</summary>
     <Theory>
     <InlineData("M", "Button6", "Button3", "MyTact[1002]={TACT_IGNORE,5,KITE_NEVER,CAST_PASSIVE,PUSH_NEVER,8225,SIZE_SMALL,RESCUE_ALL} --Poring")>
     <InlineData("H", "Button5", "Button4", "MyTact[1002]={TACT_IGNORE,5,KITE_NEVER,CAST_PASSIVE,PUSH_NEVER,1,SIZE_SMALL,RESCUE_ALL} --Poring")>
