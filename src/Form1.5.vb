@@ -110,7 +110,7 @@ Partial Public Class Form1
                 ' "Default" is always written under index 0. Every other name must exist as a key
                 ' in M_TactID and M_Tactics, or the Collection lookup throws.
                 M_ID = If(M_Name = "Default", 0, M_TactID(M_Name))
-                M_Values = CType(M_Tactics(M_Name), String())
+                M_Values = M_Tactics(M_Name)
                 ' Exactly elements 0 to 7 are joined verbatim into a Lua table, so each array
                 ' needs at least eight entries and each entry must already be valid Lua. For
                 ' example, ID 5 with values 1 to 8 gives "MyTact[5]={1,2,3,4,5,6,7,8} --Name". If
@@ -127,7 +127,7 @@ Partial Public Class Form1
         For Each H_Name In H_TactList.Items
             If H_Name <> "New Entry" Then
                 H_ID = If(H_Name = "Default", 0, H_TactID(H_Name))
-                H_Values = CType(H_Tactics(H_Name), String())
+                H_Values = H_Tactics(H_Name)
                 PrintLine(filenum, "MyTact[" & H_ID & "]={" & H_Values(0) & "," & H_Values(1) & "," & H_Values(2) & "," & H_Values(3) & "," & H_Values(4) & "," & H_Values(5) & "," & H_Values(6) & "," & H_Values(7) & "} --" & H_Name)
             End If
         Next
@@ -138,11 +138,11 @@ Partial Public Class Form1
         PrintLine(filenum, "MyPVPTact={}")
         For Each PVP_Name In M_PVPTactList.Items
             If PVP_Name <> "New Entry" Then
-                PVP_Values = CType(M_PVPTactics(PVP_Name), String())
+                PVP_Values = M_PVPTactics(PVP_Name)
                 ' Unlike the other tables, the list text itself becomes the index, with no ID
                 ' lookup, no Default mapping and no trailing name comment. The item text must
                 ' therefore already be a usable Lua key.
-                PrintLine(filenum, "MyPVPTact[" & CStr(PVP_Name) & "]={" & PVP_Values(0) & "," & PVP_Values(1) & "," & PVP_Values(2) & "," & PVP_Values(3) & "," & PVP_Values(4) & "," & PVP_Values(5) & "," & PVP_Values(6) & "," & PVP_Values(7) & "}")
+                PrintLine(filenum, "MyPVPTact[" & PVP_Name & "]={" & PVP_Values(0) & "," & PVP_Values(1) & "," & PVP_Values(2) & "," & PVP_Values(3) & "," & PVP_Values(4) & "," & PVP_Values(5) & "," & PVP_Values(6) & "," & PVP_Values(7) & "}")
             End If
         Next
         FileClose(filenum)

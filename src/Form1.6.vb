@@ -9,7 +9,7 @@ Partial Public Class Form1
         ' defaults in the Else branch.
         If M_TactList.SelectedItem <> "New Entry" And M_TactList.SelectedItem <> "" Then
 
-            Dim mobname As String = CStr(M_TactList.SelectedItem)
+            Dim mobname As String = M_TactList.SelectedItem
             M_MobName.Text = mobname
             ' The mob name is the key in M_Tactics and M_TactID, so it is locked while an existing
             ' entry is shown; a save then replaces that entry instead of creating a second one.
@@ -18,8 +18,7 @@ Partial Public Class Form1
             ' first type instead of the previous mob's.
             M_Debuff_Type.SelectedIndex = 0
 
-            ' NumericUpDown.Value is Decimal, so the stored ID is converted back with CDec.
-            M_MID.Value = CDec(M_TactID(mobname))
+            M_MID.Value = M_TactID(mobname)
 
 
             'Now set all the other stuff according to their array settings
@@ -54,7 +53,7 @@ Partial Public Class Form1
                 ' enables debuffing with the type left at its reset value.
                 If CInt(M_Tactics(mobname)(5)) > 0 Then
                     M_TactDebuff.SelectedIndex = 1
-                    M_Debuff_Type.SelectedIndex = CInt(DEBUFF_SKILL(M_Tactics(mobname)(5)))
+                    M_Debuff_Type.SelectedIndex = DEBUFF_SKILL(M_Tactics(mobname)(5))
                 Else
                     M_TactDebuff.SelectedIndex = 1
                 End If
@@ -72,8 +71,8 @@ Partial Public Class Form1
                 M_TactSkill.SelectedIndex = TACT_SKILL(M_Tactics(mobname)(1))
                 M_skillcount.Enabled = False
             Else
-                M_TactSkill.SelectedIndex = CInt(TACT_SKILL("Custom"))
-                M_skillcount.Value = CDec(M_Tactics(mobname)(1))
+                M_TactSkill.SelectedIndex = TACT_SKILL("Custom")
+                M_skillcount.Value = M_Tactics(mobname)(1)
                 M_skillcount.Enabled = True
             End If
 
@@ -104,7 +103,7 @@ Partial Public Class Form1
             M_TactSkill.SelectedIndex = 0
             M_MobName.Text = "New Monster"
             M_MobName.Enabled = True
-            M_MID.Value = CDec(1000)
+            M_MID.Value = 1000
 
         End If
 
@@ -139,27 +138,27 @@ Partial Public Class Form1
 
         ' The *2 lookups are indexed from 1 while SelectedIndex starts at 0, hence the +1; e.g.
         ' SelectedIndex 2 reads item 3.
-        Dim Basic As String = CStr(TACT_BASIC2(M_TactBasic.SelectedIndex + 1))
-        Dim Skill As String = "AutoSkillLimit"
+        Dim Basic As String = TACT_BASIC2(M_TactBasic.SelectedIndex + 1)
+        Dim Skill As String
         ' A "Custom" skill choice saves the numeric count itself, which the loader later
         ' recognises because it is not a TACT_SKILL key.
         If TACT_SKILL2(M_TactSkill.SelectedIndex + 1) = "Custom" Then
-            Skill = CStr(M_skillcount.Value)
+            Skill = M_skillcount.Value
         Else
-            Skill = CStr(TACT_SKILL2(M_TactSkill.SelectedIndex + 1))
+            Skill = TACT_SKILL2(M_TactSkill.SelectedIndex + 1)
         End If
-        Dim Kite As String = CStr(TACT_KITE2(M_TactKite.SelectedIndex + 1))
-        Dim Cast As String = CStr(TACT_CAST2(M_TactCast.SelectedIndex + 1))
-        Dim Push As String = CStr(TACT_PUSH2(M_TactPush.SelectedIndex + 1))
+        Dim Kite As String = TACT_KITE2(M_TactKite.SelectedIndex + 1)
+        Dim Cast As String = TACT_CAST2(M_TactCast.SelectedIndex + 1)
+        Dim Push As String = TACT_PUSH2(M_TactPush.SelectedIndex + 1)
         Dim Debuff As String
 
         If M_TactDebuff.SelectedIndex = 0 Then
             Debuff = "DEBUFF_NEVER"
         Else
-            Debuff = CStr(DEBUFF_SKILL2(M_Debuff_Type.SelectedIndex + 1))
+            Debuff = DEBUFF_SKILL2(M_Debuff_Type.SelectedIndex + 1)
         End If
-        Dim Size As String = CStr(TACT_SIZE2(M_TactSize.SelectedIndex + 1))
-        Dim Rescue As String = CStr(TACT_RESCUE2(M_TactRescue.SelectedIndex + 1))
+        Dim Size As String = TACT_SIZE2(M_TactSize.SelectedIndex + 1)
+        Dim Rescue As String = TACT_RESCUE2(M_TactRescue.SelectedIndex + 1)
 
         ' Field order must match the indices the loaders read: 0 basic, 1 skill, 2 kite, 3 cast, 4
         ' push, 5 debuff, 6 size, 7 rescue.
@@ -185,20 +184,20 @@ Partial Public Class Form1
             H_TactList.Items.Add(H_MobName.Text)
         End If
 
-        Dim Basic As String = CStr(TACT_BASIC2(H_TactBasic.SelectedIndex + 1))
-        Dim Skill As String = "AutoSkillLimit"
+        Dim Basic As String = TACT_BASIC2(H_TactBasic.SelectedIndex + 1)
+        Dim Skill As String
         If TACT_SKILL2(H_TactSkill.SelectedIndex + 1) = "Custom" Then
-            Skill = CStr(H_Skillcount.Value)
+            Skill = H_Skillcount.Value
         Else
-            Skill = CStr(TACT_SKILL2(H_TactSkill.SelectedIndex + 1))
+            Skill = TACT_SKILL2(H_TactSkill.SelectedIndex + 1)
         End If
-        Dim Kite As String = CStr(TACT_KITE2(H_TactKite.SelectedIndex + 1))
-        Dim Cast As String = CStr(TACT_CAST2(H_TactCast.SelectedIndex + 1))
-        Dim Push As String = CStr(TACT_PUSH2(H_TactPush.SelectedIndex + 1))
+        Dim Kite As String = TACT_KITE2(H_TactKite.SelectedIndex + 1)
+        Dim Cast As String = TACT_CAST2(H_TactCast.SelectedIndex + 1)
+        Dim Push As String = TACT_PUSH2(H_TactPush.SelectedIndex + 1)
         ' This side has no debuff type to choose, so debuffing is stored as the first type, "1".
-        Dim Debuff As String = If(H_TactDebuff.SelectedIndex = 0, "DEBUFF_NEVER", CStr(DEBUFF_SKILL2(1)))
-        Dim Size As String = CStr(TACT_SIZE2(H_TactSize.SelectedIndex + 1))
-        Dim Rescue As String = CStr(TACT_RESCUE2(H_TactRescue.SelectedIndex + 1))
+        Dim Debuff As String = If(H_TactDebuff.SelectedIndex = 0, "DEBUFF_NEVER", DEBUFF_SKILL2(1))
+        Dim Size As String = TACT_SIZE2(H_TactSize.SelectedIndex + 1)
+        Dim Rescue As String = TACT_RESCUE2(H_TactRescue.SelectedIndex + 1)
 
         Dim entry As String() = {Basic, Skill, Kite, Cast, Push, Debuff, Size, Rescue}
         ' Same eight-field order as the M_ entries, so both sides share one loader layout.
@@ -222,11 +221,11 @@ Partial Public Class Form1
 
         If H_TactList.SelectedItem <> "New Entry" And H_TactList.SelectedItem <> "" Then
 
-            Dim mobname As String = CStr(H_TactList.SelectedItem)
+            Dim mobname As String = H_TactList.SelectedItem
             H_MobName.Text = mobname
             H_MobName.Enabled = False
 
-            H_MID.Value = CDec(H_TactID(mobname))
+            H_MID.Value = H_TactID(mobname)
 
 
             'Now set all the other stuff according to their array settings
@@ -277,8 +276,8 @@ Partial Public Class Form1
                 H_TactSkill.SelectedIndex = TACT_SKILL(H_Tactics(mobname)(1))
                 H_Skillcount.Enabled = False
             Else
-                H_TactSkill.SelectedIndex = CInt(TACT_SKILL("Custom"))
-                H_Skillcount.Value = CDec(H_Tactics(mobname)(1))
+                H_TactSkill.SelectedIndex = TACT_SKILL("Custom")
+                H_Skillcount.Value = H_Tactics(mobname)(1)
                 H_Skillcount.Enabled = True
             End If
 
@@ -307,7 +306,7 @@ Partial Public Class Form1
             H_TactSkill.SelectedIndex = 0
             H_MobName.Text = "New Monster"
             H_MobName.Enabled = True
-            H_MID.Value = CDec(1000)
+            H_MID.Value = 1000
 
         End If
 

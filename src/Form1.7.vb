@@ -84,7 +84,7 @@ Partial Public Class Form1
             Me.M_PVP_TactKite.SelectedIndex = 1
             Me.M_PVPSizeMed.Checked = True
             Me.M_PVP_TactPush.SelectedIndex = 1
-            Me.M_PVPMobName.Text = 0
+            Me.M_PVPMobName.Text = "0"
             Me.M_PVPMobName.Enabled = True
             Me.M_PVP_TactRescue.SelectedIndex = 0
             Me.M_PVP_TactSkill.SelectedIndex = 0
@@ -117,7 +117,7 @@ Partial Public Class Form1
         End If
 
         Dim tactic_basic As String = TACT_BASIC2(M_PVP_TactBasic.SelectedIndex + 1)
-        Dim tactic_skill As String = "AutoSkillLimit"
+        Dim tactic_skill As String
         ' For Custom, the spinner's number is stored as the skill limit instead of a preset name.
         If TACT_SKILL2(M_PVP_TactSkill.SelectedIndex + 1) = "Custom" Then
             tactic_skill = M_PVPskillcount.Value
@@ -128,7 +128,7 @@ Partial Public Class Form1
 
         Dim tactic_PassReact As String = "CAST_REACT"
 
-        If True = M_PVPCastPassive.Checked Then
+        If M_PVPCastPassive.Checked Then
             tactic_PassReact = "CAST_PASSIVE"
         End If
 
