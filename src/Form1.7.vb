@@ -173,8 +173,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub M_TactSkill_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles M_TactSkill.SelectedIndexChanged
-        ' The count spinner is enabled only when the fourth option, index 3, is chosen.
-        If M_TactSkill.SelectedIndex = 3 Then
+        ' The count spinner is enabled only when Custom is chosen.
+        If M_TactSkill.SelectedIndex = TACT_SKILL("Custom") Then
             M_skillcount.Enabled = True
         Else
             M_skillcount.Enabled = False
@@ -182,7 +182,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub H_TactSkill_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles H_TactSkill.SelectedIndexChanged
-        If H_TactSkill.SelectedIndex = 3 Then
+        If H_TactSkill.SelectedIndex = TACT_SKILL("Custom") Then
             H_Skillcount.Enabled = True
         Else
             H_Skillcount.Enabled = False
