@@ -1,8 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     ''' <summary>
     ''' Collection indexes from 1, compares keys case-insensitively, and throws ArgumentException on
     ''' a duplicate key.
